@@ -77,7 +77,7 @@ Public Class ADSetup
             bankcode.Text = IIf(IsDBNull(dR.Rows(0)!bankcode), "", dR.Rows(0)!bankcode)
             ' A null location shows as 0, but a null ageing period leaves its box blank. Both
             ' blanks and 0 are saved back as 0.
-            defaloca.Text = IIf(IsDBNull(dR.Rows(0)!defaloca), 0, Val(dR.Rows(0)!defaloca))
+            defaloca.Text = If(IsDBNull(dR.Rows(0)!defaloca), 0, Val(dR.Rows(0)!defaloca))
             If IsDBNull(dR.Rows(0)!ageperd1) Then
             Else
                 AgePerd1.Text = Val(dR.Rows(0)!ageperd1)
