@@ -61,6 +61,7 @@ Public Class ADSetupTests
     Private Sub Run(ParamArray xSteps() As (Kind As String, Act As Action(Of Form)))
         Dim xNext As Integer = 0
         Dim xError As Exception = Nothing
+        Dim xStop As Boolean = False
         Dim xDone As New ManualResetEventSlim
         mRuns.Add(
             Sub()
@@ -68,6 +69,7 @@ Public Class ADSetupTests
                 AddHandler xTimer.Tick,
                     Sub()
                         Dim f As Form = Form.ActiveForm
+                        If xStop Then Application.ExitThread()
                         If f Is Nothing OrElse xNext >= xSteps.Length OrElse f.GetType.Name <> xSteps(xNext).Kind Then Exit Sub
                         Dim xAct = xSteps(xNext).Act
                         xNext += 1
@@ -86,7 +88,11 @@ Public Class ADSetupTests
                 xTimer.Dispose()
                 xDone.Set()
             End Sub)
-        Assert.True(xDone.Wait(30000), "the form did not close after step " & xNext)
+        If Not xDone.Wait(30000) Then
+            xStop = True
+            xDone.Wait(5000)
+            Assert.Fail("the form did not close after step " & xNext)
+        End If
         If xError IsNot Nothing Then Throw xError
         Assert.Equal(xSteps.Length, xNext)
     End Sub
