@@ -42,8 +42,8 @@ Public Class ADSetupTests
         Return dT.Rows(0)
     End Function
 
-    ' Every run shares one STA thread, as the program's forms do: under Mono, forms shown from a
-    ' second thread got no keys.
+    ' Every run shares one STA thread, as the program's forms do: under Mono, runs on new threads
+    ' lost keys and crashed the test host.
     Private Shared ReadOnly mRuns As New Concurrent.BlockingCollection(Of Action)
 
     Shared Sub New()
@@ -98,12 +98,12 @@ Public Class ADSetupTests
     End Sub
 
     ' Presses real keys through the X server (SendKeys drops Escape under Mono).
-    Private Shared Sub Keys(ByVal xKeys As String)
+    Private Shared Sub TypeKeys(ByVal xKeys As String)
         Process.Start("xdotool", "key --delay 100 " & xKeys).WaitForExit()
     End Sub
 
     Private Shared Function Press(ByVal xKind As String, ByVal xKeys As String) As (String, Action(Of Form))
-        Return (xKind, Sub(f) Keys(xKeys))
+        Return (xKind, Sub(f) TypeKeys(xKeys))
     End Function
 
     Private Shared Function OnForm(ByVal xAct As Action(Of ADSetup)) As (String, Action(Of Form))
@@ -115,7 +115,7 @@ Public Class ADSetupTests
         Return ("MessageBoxForm",
                 Sub(f)
                     mMessages.Add(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-                    Keys("Return")
+                    TypeKeys("Return")
                 End Sub)
     End Function
 
@@ -235,7 +235,7 @@ Public Class ADSetupTests
         Run(Press("HelpForm", "Escape"),
             OnForm(Sub(f)
                        f.cashcode.Focus()
-                       Keys("Return")
+                       TypeKeys("Return")
                    End Sub),
             OnForm(Sub(f)
                        xFocus = f.ActiveControl.Name
