@@ -26,7 +26,7 @@ Public Module MdlHelp
         Public Sub New()
             Controls.Add(Grid)
             Size = New Size(500, 400)
-            StartPosition = FormStartPosition.CenterParent
+            StartPosition = FormStartPosition.CenterScreen
         End Sub
 
         Private Sub Pick()
