@@ -41,27 +41,27 @@ Public Class ADSetup
 
     Private Sub ADSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim dR As DataTable
-        Dim xsupp As String
-        Dim xdefault As String = ""
+        Dim xbranch As String
+        Dim xversion As String = ""
 
 
-        Dim S As String = Me.GetType.Assembly.GetName.Name
-        S = S + ".dll"
+        Dim xassembly As String = Me.GetType.Assembly.GetName.Name
+        xassembly = xassembly + ".dll"
         ' If the assembly file is not found in sComponentPath, the title ends with an empty
         ' version.
-        If System.IO.File.Exists(sComponentPath + "\" + S) Then
-            Dim v = FileVersionInfo.GetVersionInfo(sComponentPath + "\" + S)
-            xdefault = v.FileVersion.ToString()
+        If System.IO.File.Exists(sComponentPath + "\" + xassembly) Then
+            Dim v = FileVersionInfo.GetVersionInfo(sComponentPath + "\" + xassembly)
+            xversion = v.FileVersion.ToString()
         End If
-        Me.Text = sMenudesc & " @ " & sCompName & " (" & sUserId & ") Ver. " & xdefault
-        xsupp = ""
+        Me.Text = sMenudesc & " @ " & sCompName & " (" & sUserId & ") Ver. " & xversion
+        xbranch = ""
         ' A blank lookup result falls back to the session branch. Otherwise Val keeps only the
         ' leading number, and text that does not start with a digit becomes branch 0.
-        xsupp = HelpShow("brancode", Me.Name, Me.brancode.Text, "brancode")
-        If Len(Trim(xsupp)) <= 0 Then
+        xbranch = HelpShow("brancode", Me.Name, Me.brancode.Text, "brancode")
+        If Len(Trim(xbranch)) <= 0 Then
             brancode.Text = sBranCode
         Else
-            brancode.Text = Val(xsupp)
+            brancode.Text = Val(xbranch)
         End If
 
         ActiInit = Nothing
