@@ -22,7 +22,7 @@ Public Class ADSetup
             ' Enter in a TextBox, ComboBox or DateTimePicker is turned into Tab so data entry
             ' moves to the next field. Enter in any other control keeps its normal handling.
             Case Keys.Enter
-                xMcType = ActiveControl.GetType.Name.Trim.ToString.ToUpper
+                xMcType = ActiveControl.GetType.Name.Trim.ToUpper
                 If xMcType = "TextBox".ToUpper Then
                     System.Windows.Forms.SendKeys.Send("{tab}")
                     Return True
@@ -51,7 +51,7 @@ Public Class ADSetup
         ' version.
         If System.IO.File.Exists(sComponentPath + "\" + xassembly) Then
             Dim v = FileVersionInfo.GetVersionInfo(sComponentPath + "\" + xassembly)
-            xversion = v.FileVersion.ToString()
+            xversion = v.FileVersion
         End If
         Me.Text = sMenudesc & " @ " & sCompName & " (" & sUserId & ") Ver. " & xversion
         xbranch = ""
