@@ -51,7 +51,7 @@ Public Class ADSetup
         ' version.
         If System.IO.File.Exists(sComponentPath + "\" + xassembly) Then
             Dim v = FileVersionInfo.GetVersionInfo(sComponentPath + "\" + xassembly)
-            xversion = v.FileVersion
+            xversion = v.FileVersion.ToString()
         End If
         Me.Text = sMenudesc & " @ " & sCompName & " (" & sUserId & ") Ver. " & xversion
         xbranch = ""
